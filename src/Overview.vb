@@ -6,8 +6,8 @@ Public Class Overview
     ''' exact strings.
     ''' </summary>
     Public Shared Function IsConnectionAvailable()
-        ' Just a fast ping to Google.    
-        Dim objUrl As New System.Uri("http://www.google.com")
+        ' Just a fast request to the check address.
+        Dim objUrl As New System.Uri(My.Settings.InternetCheckUrl)
         Dim objWebReq As System.Net.WebRequest
         objWebReq = System.Net.WebRequest.Create(objUrl)
         Dim objResp As System.Net.WebResponse
@@ -25,7 +25,7 @@ Public Class Overview
 
     Public Shared Function GetIPAddress()
         Dim wc As New Net.WebClient
-        Return wc.DownloadString("http://automation.whatismyip.com/n09230945.asp")
+        Return wc.DownloadString(My.Settings.IPAddressUrl)
     End Function
 
     Public Sub russian()

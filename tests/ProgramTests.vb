@@ -1,0 +1,46 @@
+''' <summary>The start and the side bar: Form1 as the application framework makes it.</summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class ProgramTests
+
+    Private Shared Function Start(ByVal machine As XElement) As Form1
+        Repository.Use(machine)
+        Dim main As New Form1
+        main.Show()
+        Return main
+    End Function
+
+    <Test>
+    Public Sub TheProgramStartsWithOverviewInPanel1()
+        Using main = Start(<wmi><Win32_OperatingSystem BuildNumber="7601" LastBootUpTime="20261201083000.000000+060"/></wmi>)
+            Assert.That(main.Panel1.Controls.Count, [Is].EqualTo(1))
+            Assert.That(main.Panel1.Controls(0), [Is].InstanceOf(Of Overview))
+            Assert.That(main.Label2.Text, Does.StartWith("v 7.1.0"))
+            Assert.That(Sys_Information_7._0.My.MyProject.Forms.FormSplash.lblStatus.Text, Does.StartWith("L"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ASideBarButtonShowsItsPageAndMarksItself()
+        Using main = Start(<wmi><Win32_PhysicalMemory BankLabel="BANK 7" Capacity="1073741824"/></wmi>)
+            main.bttnMemory.PerformClick()
+            Assert.That(main.Panel1.Controls(0), [Is].InstanceOf(Of Memory))
+            Assert.That(main.bttnMemory.BackColor, [Is].EqualTo(Color.Gainsboro))
+            Assert.That(main.bttnOverview.BackColor, [Is].EqualTo(Color.Transparent))
+            Assert.That(main.picSlide.Location.Y, [Is].EqualTo(main.bttnMemory.Location.Y))
+            main.bttnSettings.PerformClick()
+            Assert.That(main.Panel1.Controls(0), [Is].InstanceOf(Of Settings))
+            Assert.That(main.bttnMemory.BackColor, [Is].EqualTo(Color.Transparent))
+            Assert.That(main.picSlide.Visible, [Is].False)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub TheBatteryButtonIsHiddenOnAMachineWithNoBattery()
+        Using main = Start(<wmi/>)
+            Assert.That(main.bttnBattery.Visible, [Is].False)
+        End Using
+        Using main = Start(<wmi><Win32_Battery Name="Cell" Availability="2"/></wmi>)
+            Assert.That(main.bttnBattery.Visible, [Is].True)
+        End Using
+    End Sub
+End Class
