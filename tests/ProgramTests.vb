@@ -11,10 +11,10 @@ Public Class ProgramTests
 
     <Test>
     Public Sub TheProgramStartsWithOverviewInPanel1()
-        Using main = Start(<wmi><Win32_OperatingSystem BuildNumber="7601" LastBootUpTime="20261201083000.000000+060"/></wmi>)
+        Using main = Start(<wmi><Win32_OperatingSystem BuildNumber="7601" InstallDate="20250314101500.000000+060" LastBootUpTime="20261201083000.000000+060"/></wmi>)
             Assert.That(main.Panel1.Controls.Count, [Is].EqualTo(1))
             Assert.That(main.Panel1.Controls(0), [Is].InstanceOf(Of Overview))
-            Assert.That(main.Label2.Text, Does.StartWith("v 7.1.0"))
+            Assert.That(main.Label2.Text, Does.StartWith("v " & Sys_Information_7._0.My.MyProject.Application.Info.Version.ToString))
             Assert.That(Sys_Information_7._0.My.MyProject.Forms.FormSplash.lblStatus.Text, Does.StartWith("L"))
         End Using
     End Sub
