@@ -43,4 +43,21 @@ Public Class ProgramTests
             Assert.That(main.bttnBattery.Visible, [Is].True)
         End Using
     End Sub
+
+    ''' <summary>Saved as the program saves on exit, and read anew as at the next start.</summary>
+    <Test>
+    Public Sub ASwitchTurnedOnTheSettingsPageIsInForceAtTheNextStart()
+        Dim settings = Repository.Settings
+        settings.Reset()
+        Assert.That(settings.CheIntStatusOnStart, [Is].EqualTo("0"))
+        Using page As New Settings
+            Repository.Click(page.togglebutton)
+            Assert.That(Repository.WaitFor(Function() settings.setAero = "0"), [Is].True)
+        End Using
+        settings.Save()
+        settings.Reload()
+        Assert.That(settings.setAero, [Is].EqualTo("0"))
+        Assert.That(settings.CheIntStatusOnStart, [Is].EqualTo("0"))
+        settings.Reset()
+    End Sub
 End Class
