@@ -11,7 +11,10 @@ Public Class Bios
         ' is returned.
         For Each mo In ct
             dtReleaseDate = Management.ManagementDateTimeConverter.ToDateTime(mo("releasedate"))
+            mo.Dispose()
         Next
+        ct.Dispose()
+        ot.Dispose()
         Return dtReleaseDate
     End Function
 End Class

@@ -30,9 +30,12 @@ Public Class Form1
         Public Sub New()
             ' objMgmt is a field reused as the loop variable, so after the loop it still refers to
             ' the last battery returned.
-            For Each objMgmt In objBat.Get()
+            Dim batteries As System.Management.ManagementObjectCollection = objBat.Get()
+            For Each objMgmt In batteries
                 batAvl = objMgmt("Availability")
             Next
+            batteries.Dispose()
+            objBat.Dispose()
         End Sub
         Public ReadOnly Property BatterAvl()
             Get
@@ -45,18 +48,18 @@ Public Class Form1
     ''' "vista", "xp" and "2000", and it returns Nothing when no test matches.
     ''' </summary>
     Public Shared Function CheckUsingVersionNumber()
-        Dim UserOsVersion As String = Environment.OSVersion.Version.ToString
-        ' Version.ToString yields four parts such as "6.1.7601.65536", and these comparisons are
-        ' made as text, character by character, not as numbers. Branch order matters: each later
-        ' test only sees versions the earlier tests rejected. For example, "6.0.6002.0" fails here
-        ' because "6.0" sorts before "6.1", then matches the "6.0" test and returns "vista".
-        If UserOsVersion >= "6.1.7600" Then
+        Dim UserOsVersion As Version = Environment.OSVersion.Version
+        ' The versions are compared part by part as numbers, so 10.0 comes after 6.1. Branch order
+        ' matters: each later test only sees versions the earlier tests rejected. For example,
+        ' 6.0.6002.0 fails here because 6.0 is below 6.1, then matches the 6.0 test and returns
+        ' "vista".
+        If UserOsVersion >= New Version(6, 1, 7600) Then
             Return "7"
-        ElseIf UserOsVersion >= "6.0" Then
+        ElseIf UserOsVersion >= New Version(6, 0) Then
             Return "vista"
-        ElseIf UserOsVersion >= "5.1" Then
+        ElseIf UserOsVersion >= New Version(5, 1) Then
             Return "xp"
-        ElseIf UserOsVersion >= "5.0" Then
+        ElseIf UserOsVersion >= New Version(5, 0) Then
             Return "2000"
         Else
             Return Nothing
@@ -120,8 +123,8 @@ Public Class Form1
         ' and picSlide's start Y of 19.
         Panel1.Controls.Add(overviw)
         Label2.Text = "v " + My.Application.Info.Version.ToString + " build " + My.Application.Info.Version.Build.ToString
-        ' From here on, any failure in Load is skipped silently. This includes a failing
-        ' DwmExtendFrameIntoClientArea call, whose result in rel is never checked.
+        ' From here on, any failure in Load is skipped silently. A DwmExtendFrameIntoClientArea
+        ' call that throws leaves rel at -1, so it gets the same fallback as one that fails.
         On Error Resume Next
         ' Windows XP and 2000 get no glass. The header labels are white in the designer for a dark
         ' background, so they are switched to black on the light gray.
@@ -141,7 +144,14 @@ Public Class Form1
                 mar.cyButtomheight = 0
 
                 Dim hWnd As IntPtr = Handle
-                Dim rel As Integer = DwmExtendFrameIntoClientArea(hWnd, mar)
+                Dim rel As Integer = -1
+                rel = DwmExtendFrameIntoClientArea(hWnd, mar)
+                ' A failed call (composition off) gets the gray header of glass turned off.
+                If rel <> 0 Then
+                    Me.BackColor = Color.FromArgb(229, 229, 229)
+                    Label1.ForeColor = Color.Black
+                    Label3.ForeColor = Color.Black
+                End If
             Else
                 ' The same gray as Panel2's designer BackColor, so the header blends with the side
                 ' bar when glass is turned off.

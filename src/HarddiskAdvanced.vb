@@ -8,14 +8,13 @@ Public Class HarddiskAdvanced
         ' Any WMI or conversion error ends the listing with no message; nodes already added stay.
         Try
             Dim mc As New ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_DiskDrive")
+            Dim disks As ManagementObjectCollection = mc.Get()
 
-            For Each winHD As ManagementObject In mc.Get()
+            treHrdDskAdvan.Nodes.Clear()
+            For Each winHD As ManagementObject In disks
                 ' Disks of other interface types are not listed.
                 If (winHD("interfacetype") = "IDE") Then
-                    treHrdDskAdvan.Nodes.Clear()
-                    ' After the clear, the new disk node is the only root, so index 0 addresses
-                    ' it.
-                    i = 0
+                    ' i counts the IDE disks listed so far, so it is the index of the new disk node.
                     treHrdDskAdvan.Nodes.Add("Harddisk Name : " & winHD("Caption"))
                     ' Bytes are divided by 1024 three times and rounded to whole units:
                     ' 500107862016 bytes gives 465.76, shown as 466.
@@ -30,10 +29,12 @@ Public Class HarddiskAdvanced
                     treHrdDskAdvan.Nodes(i).Nodes.Add("Tracks Per Cylinder : " & winHD("trackspercylinder"))
                     treHrdDskAdvan.Nodes(i).Nodes.Add("Firmware Revision : " & winHD("firmwarerevision"))
                     treHrdDskAdvan.ExpandAll()
+                    i += 1
                 End If
-
-                i += 1
+                winHD.Dispose()
             Next winHD
+            disks.Dispose()
+            mc.Dispose()
         Catch ex As Exception
 
         End Try

@@ -132,8 +132,12 @@ Public Class Overview
         lblreftooltip.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Both requests run here, off the UI thread; the IP lookup only after a successful check.
+    ''' </summary>
     Private Sub BGWRInternet_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BGWRInternet.DoWork
-        IsConnectionAvailable()
+        Dim status = IsConnectionAvailable()
+        e.Result = New Object() {status, If(status = "Connected", GetIPAddress(), Nothing)}
     End Sub
 
     Private Sub BGWRInternet_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BGWRInternet.ProgressChanged
@@ -141,12 +145,12 @@ Public Class Overview
     End Sub
 
     ''' <summary>
-    ''' This runs on the UI thread, so it can set the labels directly.
+    ''' This runs on the UI thread, so it can set the labels directly, from the worker's results.
     ''' </summary>
     Private Sub BGWRInternet_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BGWRInternet.RunWorkerCompleted
-        lblInternet.Text = IsConnectionAvailable()
-        If IsConnectionAvailable() = "Connected" Then
-            lblIPAddress.Text = GetIPAddress()
+        lblInternet.Text = e.Result(0)
+        If e.Result(0) = "Connected" Then
+            lblIPAddress.Text = e.Result(1)
         Else
             lblIPAddress.Text = "Not Connected to the internet"
         End If

@@ -58,9 +58,9 @@ Public Class Processe
                         Dim CapEndProc = retrieved("Caption")
                         Dim id = retrieved("ProcessId")
 
-                        ' Matching is by Caption, not ProcessId, so every running process sharing
-                        ' a selected row's name is ended, not only that row's process.
-                        If CapEndProc = Col1 Then
+                        ' Matching is by Caption and ProcessId, so only the selected row's process is
+                        ' ended, not every running process sharing its name.
+                        If CapEndProc = Col1 And id.ToString = lstprocesse.SelectedItems(a).SubItems(1).Text Then
                             Dim p = System.Diagnostics.Process.GetProcessById(id)
                             Try
                                 p.Kill()
@@ -100,6 +100,7 @@ Public Class Processe
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         EndProcess(lstproc)
+        EnumerateProcess(lstproc)
     End Sub
 
     Private Sub lstproc_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstproc.DoubleClick

@@ -51,14 +51,14 @@ Public Class Settings
     End Sub
     Public Sub CheckOsForSkins()
         Dim OS As String
-        OS = Environment.OSVersion.Version.ToString()
-        If OS >= "6.1.7600" Then : OS = "7"
-        ElseIf OS >= "6.0" Then : OS = "vista"
-        ElseIf OS >= "5.1" Then : OS = "xp"
+        Dim ver As Version = Environment.OSVersion.Version
+        If ver >= New Version(6, 1, 7600) Then : OS = "7"
+        ElseIf ver >= New Version(6, 0) Then : OS = "vista"
+        ElseIf ver >= New Version(5, 1) Then : OS = "xp"
             PictureBox4.Enabled = False
             togglebutton.Enabled = False
             togglebutton.Location = New Point(446, togglebutton.Location.Y)
-        ElseIf OS >= "5.0" Then : OS = "2000"
+        ElseIf ver >= New Version(5, 0) Then : OS = "2000"
             PictureBox4.Enabled = False
             togglebutton.Enabled = False
             togglebutton.Location = New Point(446, togglebutton.Location.Y)
@@ -66,7 +66,7 @@ Public Class Settings
         Else
             PictureBox4.Enabled = False
             togglebutton.Enabled = False
-            togglebutton.Location = New Point(471, togglebutton.Location.Y)
+            togglebutton.Location = New Point(446, togglebutton.Location.Y)
             lblToggStat1.Text = "Disabled"
         End If
     End Sub
@@ -76,10 +76,10 @@ Public Class Settings
     ''' </summary>
     Public Sub ShowDriverssec()
         Dim OS As String
-        OS = Environment.OSVersion.Version.ToString()
-        If OS >= "6.1.7600" Then : OS = "7"
-        ElseIf OS >= "6.0" Then : OS = "vista"
-        ElseIf OS >= "5.1" Then : OS = "xp"
+        Dim ver As Version = Environment.OSVersion.Version
+        If ver >= New Version(6, 1, 7600) Then : OS = "7"
+        ElseIf ver >= New Version(6, 0) Then : OS = "vista"
+        ElseIf ver >= New Version(5, 1) Then : OS = "xp"
             chedri.Visible = False
 
         Else

@@ -4,7 +4,7 @@ Public Class Systemd
     Public Shared Function Uptime()
         ' https://stackoverflow.com/questions/24972604/how-to-get-running-time-of-a-system
         ' get up time
-        Dim UpTimeMs = Environment.TickCount ' Init uptime to miliseconds
+        Dim UpTimeMs As Long = Environment.TickCount And &HFFFFFFFFL ' Init uptime to miliseconds, read as the unsigned 32-bit count it is
         ' Rounds to the nearest minute; e.g. 9,000,000 ms gives 150 minutes, shown as "2 hour and
         ' 30 min".
         Dim TotalMin As Integer = Math.Round(UpTimeMs / 1000 / 60) ' Convert into minutes 
@@ -31,7 +31,10 @@ Public Class Systemd
         ' Keeps the last instance's value; with no rows the default DateTime is returned.
         For Each moLBT In queryCollOS
             dtLastBoot = Management.ManagementDateTimeConverter.ToDateTime(moLBT("lastbootuptime"))
+            moLBT.Dispose()
         Next
+        queryCollOS.Dispose()
+        mosLBT.Dispose()
         Return dtLastBoot
 
     End Function

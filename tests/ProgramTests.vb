@@ -44,6 +44,22 @@ Public Class ProgramTests
         End Using
     End Sub
 
+    ''' <summary>Version 10.0 is newer than 6.1: Drivers, the system's logo and both Settings switches stay.</summary>
+    <Test>
+    Public Sub ASystemOfVersion10IsTakenForTheNewest()
+        Repository.OnVersion(New Version(10, 0, 19045, 0),
+            Sub()
+                Using main = Start(<wmi><Win32_OperatingSystem BuildNumber="19045" InstallDate="20250314101500.000000+060" LastBootUpTime="20261201083000.000000+060"/></wmi>)
+                    Assert.That(main.bttnDrivers.Visible, [Is].True)
+                    Assert.That(CType(main.Panel1.Controls(0), Overview).PictureBox2.Image, [Is].Not.Null)
+                    main.bttnSettings.PerformClick()
+                    Dim page = CType(main.Panel1.Controls(0), Settings)
+                    Assert.That(page.togglebutton.Enabled, [Is].True)
+                    Assert.That(page.chedri.Visible, [Is].True)
+                End Using
+            End Sub)
+    End Sub
+
     ''' <summary>Saved as the program saves on exit, and read anew as at the next start.</summary>
     <Test>
     Public Sub ASwitchTurnedOnTheSettingsPageIsInForceAtTheNextStart()

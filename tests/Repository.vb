@@ -24,6 +24,18 @@ Public Class Repository
         Environment.SetEnvironmentVariable("WMI_REPOSITORY", path)
     End Sub
 
+    ''' <summary>Runs the action on a system of this version: Mono keeps Environment.OSVersion in Environment.os.</summary>
+    Public Shared Sub OnVersion(ByVal version As Version, ByVal action As Action)
+        Dim field = GetType(Environment).GetField("os", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
+        Dim real = Environment.OSVersion
+        field.SetValue(Nothing, New System.OperatingSystem(real.Platform, version))
+        Try
+            action()
+        Finally
+            field.SetValue(Nothing, real)
+        End Try
+    End Sub
+
     Public Shared Sub Click(ByVal target As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty})
     End Sub

@@ -29,11 +29,50 @@ Public Class WmiTests
                 Assert.That(page.lblSysBootUpDt.Text, [Is].EqualTo(boot.ToString))
                 Assert.That(page.lblInternet.Text, [Is].EqualTo("Connected"))
                 Assert.That(page.lblIPAddress.Text, [Is].EqualTo("127.0.0.1"))
+
+                ' The refresh icon asks a site that answers after a second; the UI thread never waits.
+                Dim slow = SlowSite("http://127.0.0.1:18082/")
+                Try
+                    Repository.UseWeb("http://127.0.0.1:18082/")
+                    Repository.Click(page.PictureBox4)
+                    Dim last = Now, longest = TimeSpan.Zero
+                    Assert.That(Repository.WaitFor(Function()
+                                                       If Now - last > longest Then longest = Now - last
+                                                       last = Now
+                                                       Return page.PictureBox4.Enabled
+                                                   End Function), [Is].True)
+                    Assert.That(page.lblInternet.Text, [Is].EqualTo("Connected"))
+                    Assert.That(page.lblIPAddress.Text, [Is].EqualTo("10.0.0.7"))
+                    Assert.That(longest, [Is].LessThan(TimeSpan.FromSeconds(0.5)))
+                Finally
+                    slow.Stop()
+                End Try
             End Using
         Finally
             web.Stop()
         End Try
     End Sub
+
+    Private Shared Function SlowSite(ByVal prefix As String) As Net.HttpListener
+        Dim listener As New Net.HttpListener
+        listener.Prefixes.Add(prefix)
+        listener.Start()
+        Dim serve As New Threading.Thread(Sub()
+                                              While listener.IsListening
+                                                  Try
+                                                      Dim context = listener.GetContext()
+                                                      Threading.Thread.Sleep(1000)
+                                                      Dim body = Text.Encoding.UTF8.GetBytes("10.0.0.7")
+                                                      context.Response.OutputStream.Write(body, 0, body.Length)
+                                                      context.Response.Close()
+                                                  Catch ex As Exception
+                                                      ' Stopped.
+                                                  End Try
+                                              End While
+                                          End Sub) With {.IsBackground = True}
+        serve.Start()
+        Return listener
+    End Function
 
     <Test>
     Public Sub OverviewWithoutAnAnswerOrCheck()
@@ -68,6 +107,7 @@ Public Class WmiTests
     <Test>
     Public Sub EndProcessEndsTheSelectedProcess()
         Dim started = Process.Start("sleep", "300")
+        Dim sameName = Process.Start("sleep", "300")
         Try
             Using page As New Processe, host As New Form
                 host.Controls.Add(page)
@@ -77,9 +117,11 @@ Public Class WmiTests
                 row.Selected = True
                 page.Button1.PerformClick()
                 Assert.That(started.WaitForExit(5000), [Is].True)
+                Assert.That(sameName.WaitForExit(500), [Is].False)
             End Using
         Finally
             If Not started.HasExited Then started.Kill()
+            If Not sameName.HasExited Then sameName.Kill()
         End Try
     End Sub
 
@@ -88,14 +130,18 @@ Public Class WmiTests
         Repository.Use(<wmi>
                            <Win32_DiskDrive Caption="IDE Disk" Size="500107862016" InterfaceType="IDE" BytesPerSector="512"/>
                            <Win32_DiskDrive Caption="SCSI Disk" Size="250056737280" InterfaceType="SCSI"/>
+                           <Win32_DiskDrive Caption="Second IDE Disk" Size="250056737280" InterfaceType="IDE" BytesPerSector="4096"/>
                        </wmi>)
         Using form As New HarddiskAdvanced
             form.Show()
-            Assert.That(form.treHrdDskAdvan.Nodes.Count, [Is].EqualTo(1))
+            Assert.That(form.treHrdDskAdvan.Nodes.Count, [Is].EqualTo(2))
             Dim disk = form.treHrdDskAdvan.Nodes(0)
             Assert.That(disk.Text, [Is].EqualTo("Harddisk Name : IDE Disk"))
             Assert.That(disk.Nodes(0).Text, [Is].EqualTo("Size : 466 GBytes"))
             Assert.That(disk.Nodes(1).Text, [Is].EqualTo("Bytes Per Sector : 512"))
+            Dim second = form.treHrdDskAdvan.Nodes(1)
+            Assert.That(second.Text, [Is].EqualTo("Harddisk Name : Second IDE Disk"))
+            Assert.That(second.Nodes(1).Text, [Is].EqualTo("Bytes Per Sector : 4096"))
         End Using
     End Sub
 

@@ -4,6 +4,7 @@ Imports System.Text.RegularExpressions
 Imports System.Xml
 
 Public Class ManagementObjectSearcher
+    Inherits ComponentModel.Component
     Private ReadOnly query As String
 
     Public Sub New(queryString As String)
@@ -57,11 +58,15 @@ Public Class ManagementObjectSearcher
 End Class
 
 Public Class ManagementObjectCollection
-    Implements IEnumerable
+    Implements IEnumerable, IDisposable
     Private ReadOnly items As List(Of ManagementObject)
 
     Friend Sub New(list As List(Of ManagementObject))
         items = list
+    End Sub
+
+    ' Holds nothing to release.
+    Public Sub Dispose() Implements IDisposable.Dispose
     End Sub
 
     Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
@@ -70,6 +75,7 @@ Public Class ManagementObjectCollection
 End Class
 
 Public Class ManagementObject
+    Inherits ComponentModel.Component
     Private ReadOnly props As New List(Of PropertyData)
 
     Friend Sub Add(name As String, value As Object)
