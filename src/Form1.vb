@@ -133,6 +133,7 @@ Public Class Form1
             Label1.ForeColor = Color.Black
             Label3.ForeColor = Color.Black
         Else
+            Dim rel As Integer = -1
             If My.Settings.setAero = "1" Then
                 Dim mar As New MARGINS()
                 mar.cxLeftWidth = 0
@@ -144,17 +145,11 @@ Public Class Form1
                 mar.cyButtomheight = 0
 
                 Dim hWnd As IntPtr = Handle
-                Dim rel As Integer = -1
                 rel = DwmExtendFrameIntoClientArea(hWnd, mar)
-                ' A failed call (composition off) gets the gray header of glass turned off.
-                If rel <> 0 Then
-                    Me.BackColor = Color.FromArgb(229, 229, 229)
-                    Label1.ForeColor = Color.Black
-                    Label3.ForeColor = Color.Black
-                End If
-            Else
+            End If
+            If rel <> 0 Then
                 ' The same gray as Panel2's designer BackColor, so the header blends with the side
-                ' bar when glass is turned off.
+                ' bar when glass is turned off or the call failed (composition off).
                 Me.BackColor = Color.FromArgb(229, 229, 229)
                 Label1.ForeColor = Color.Black
                 Label3.ForeColor = Color.Black

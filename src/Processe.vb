@@ -40,6 +40,7 @@ Public Class Processe
         ' Each selected row runs its own full Win32_Process query.
         For a As Integer = 0 To lstprocesse.SelectedItems.Count - 1
             Dim Col1 = lstprocesse.SelectedItems(a).Text
+            Dim Col2 = lstprocesse.SelectedItems(a).SubItems(1).Text
             Try
                 Dim objmngmntend As ManagementObjectSearcher
                 Dim RetrieveData As ManagementObjectCollection
@@ -60,7 +61,7 @@ Public Class Processe
 
                         ' Matching is by Caption and ProcessId, so only the selected row's process is
                         ' ended, not every running process sharing its name.
-                        If CapEndProc = Col1 And id.ToString = lstprocesse.SelectedItems(a).SubItems(1).Text Then
+                        If CapEndProc = Col1 And id.ToString = Col2 Then
                             Dim p = System.Diagnostics.Process.GetProcessById(id)
                             Try
                                 p.Kill()
