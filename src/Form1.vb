@@ -1,29 +1,24 @@
 Imports System.Runtime.InteropServices
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Color
-Imports System.Runtime.CompilerServices
-Imports System.Management
 Public Class Form1
-    Dim overviw As Overview
-    Dim aboutd As About
-    Dim opersys As OperatingSystem
-    Dim MtherBrd As Motherboard
-    Dim memor As Memory
-    Dim proc As Processor
-    Dim video As Graphiccard
-    Dim Peri As Peripherals
-    Dim dri As Drivers
-    Dim soft As Software
-    Dim proses As Processe
-    Dim stor As StorageDevices
-    Dim bat As Battery
-    Dim setd As Settings
+    Dim overviewPage As Overview
+    Dim aboutPage As About
+    Dim operatingSystemPage As OperatingSystem
+    Dim motherboardPage As Motherboard
+    Dim memoryPage As Memory
+    Dim processorPage As Processor
+    Dim graphicsPage As Graphiccard
+    Dim peripheralsPage As Peripherals
+    Dim driversPage As Drivers
+    Dim softwarePage As Software
+    Dim processesPage As Processe
+    Dim storagePage As StorageDevices
+    Dim batteryPage As Battery
+    Dim settingsPage As Settings
     ''' <summary>
     ''' Queries Win32_Battery once, at construction. The loop keeps only the last instance's
     ''' Availability value. With no battery instance, batAvl stays Nothing.
     ''' </summary>
-    Public Class ClsEDI
+    Public Class BatteryInfo
         Dim objBat As New System.Management.ManagementObjectSearcher("SELECT * FROM Win32_Battery")
         Private objMgmt As System.Management.ManagementObject
         Private batAvl As String
@@ -37,7 +32,7 @@ Public Class Form1
             batteries.Dispose()
             objBat.Dispose()
         End Sub
-        Public ReadOnly Property BatterAvl()
+        Public ReadOnly Property Availability()
             Get
                 Return batAvl
             End Get
@@ -66,7 +61,7 @@ Public Class Form1
         End If
     End Function
     <DllImport("dwmapi.dll")> _
-    Shared Function DwmExtendFrameIntoClientArea(hWnd As IntPtr, ByRef pMarinset As MARGINS) As Integer
+    Shared Function DwmExtendFrameIntoClientArea(hWnd As IntPtr, ByRef pMarInset As MARGINS) As Integer
     End Function
 
     ''' <summary>
@@ -77,20 +72,16 @@ Public Class Form1
         Public cxLeftWidth As Integer
         Public cxRightWidth As Integer
         Public cyTopHeight As Integer
-        Public cyButtomheight As Integer
+        Public cyBottomHeight As Integer
     End Structure
     ''' <summary>
     ''' Shows the six snowflake pictures only when the local month is December, or hides them all
-    ''' when enabl is False. It returns Nothing, and the value is not used by the caller shown.
+    ''' when enable is False. It returns Nothing, and the value is not used by the caller shown.
     ''' </summary>
-    Public Shared Function Snowflakes(ByVal enabl As Boolean, ByRef f1 As PictureBox, ByVal f2 As PictureBox, ByVal f3 As PictureBox, ByVal f4 As PictureBox, ByVal f5 As PictureBox, ByVal f6 As PictureBox)
-        If enabl = True Then
-            Dim date1 = My.Computer.Clock.LocalTime
-            Dim Scftr = date1.Month
-            Select Case Scftr
-                ' Month is an Integer, so the string "12" is converted to a number before the
-                ' comparison.
-                Case "12"
+    Public Shared Function Snowflakes(ByVal enable As Boolean, ByVal f1 As PictureBox, ByVal f2 As PictureBox, ByVal f3 As PictureBox, ByVal f4 As PictureBox, ByVal f5 As PictureBox, ByVal f6 As PictureBox)
+        If enable = True Then
+            Select Case My.Computer.Clock.LocalTime.Month
+                Case 12
                     f1.Visible = True
                     f2.Visible = True
                     f3.Visible = True
@@ -121,7 +112,7 @@ Public Class Form1
         Panel1.Controls.Clear()
         ' Overview is the starting page, which matches bttnOverview's designer colour of Gainsboro
         ' and picSlide's start Y of 19.
-        Panel1.Controls.Add(overviw)
+        Panel1.Controls.Add(overviewPage)
         Label2.Text = "v " + My.Application.Info.Version.ToString + " build " + My.Application.Info.Version.Build.ToString
         ' From here on, any failure in Load is skipped silently. A DwmExtendFrameIntoClientArea
         ' call that throws leaves rel at -1, so it gets the same fallback as one that fails.
@@ -142,7 +133,7 @@ Public Class Form1
                 ' only the header strip above them. The designer's black form background is what
                 ' shows as glass in that region.
                 mar.cyTopHeight = 73
-                mar.cyButtomheight = 0
+                mar.cyBottomHeight = 0
 
                 Dim hWnd As IntPtr = Handle
                 rel = DwmExtendFrameIntoClientArea(hWnd, mar)
@@ -167,36 +158,36 @@ Public Class Form1
         ' The splash texts run in the same order as the constructors that follow, so each message
         ' names the page currently being loaded.
         FormSplash.Status("Loading About...")
-        aboutd = New About
+        aboutPage = New About
         FormSplash.Status("Loading Overview...")
-        overviw = New Overview
+        overviewPage = New Overview
         FormSplash.Status("Loading Operating System Information...")
-        opersys = New OperatingSystem
+        operatingSystemPage = New OperatingSystem
         FormSplash.Status("Loading Motherboard Information...")
-        MtherBrd = New Motherboard
+        motherboardPage = New Motherboard
         FormSplash.Status("Loading Graphic Card Information...")
-        video = New Graphiccard
+        graphicsPage = New Graphiccard
         FormSplash.Status("Loading Memory Information...")
-        memor = New Memory
+        memoryPage = New Memory
         FormSplash.Status("Loading Processor Information...")
-        proc = New Processor
+        processorPage = New Processor
         FormSplash.Status("Loading Peripherals Information...")
-        Peri = New Peripherals
+        peripheralsPage = New Peripherals
         FormSplash.Status("Listing Softwares...")
-        soft = New Software
+        softwarePage = New Software
         FormSplash.Status("Listing Processes...")
-        proses = New Processe
+        processesPage = New Processe
         FormSplash.Status("Loading Battery Information...")
-        bat = New Battery
+        batteryPage = New Battery
         FormSplash.Status("Listing Storage Devices...")
-        stor = New StorageDevices
+        storagePage = New StorageDevices
         FormSplash.Status("Loading Settings...")
-        setd = New Settings
-        ' The Drivers page is built only on "7" or "vista". Otherwise dri stays Nothing and its
+        settingsPage = New Settings
+        ' The Drivers page is built only on "7" or "vista". Otherwise driversPage stays Nothing and its
         ' button is hidden, so the user can never reach it.
         If CheckUsingVersionNumber() = "7" Or CheckUsingVersionNumber() = "vista" Then
             FormSplash.Status("Listing System Drivers...")
-            dri = New Drivers
+            driversPage = New Drivers
         Else
             bttnDrivers.Visible = False
             ' Each button below Drivers moves up 38 pixels (31 height plus a 7 gap) to close the
@@ -208,11 +199,11 @@ Public Class Form1
             bttnBattery.Location = New Point(3, 399)
         End If
 
-        Dim mybtry As New ClsEDI
-        With mybtry
+        Dim myBattery As New BatteryInfo
+        With myBattery
             ' A Nothing value compares equal to "" here, so a machine without a Win32_Battery
             ' instance loses the Battery button.
-            If .BatterAvl = "" Then
+            If .Availability = "" Then
                 bttnBattery.Visible = False
             End If
         End With
@@ -223,9 +214,9 @@ Public Class Form1
         ' The Contains test stops a second click from clearing and re-adding the page already
         ' shown. Controls.Clear only detaches pages without disposing them, which is why they can
         ' be added again later.
-        If Not Panel1.Contains(aboutd) Then
+        If Not Panel1.Contains(aboutPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(aboutd)
+            Panel1.Controls.Add(aboutPage)
             ' About and Settings sit in the header, not in Panel2, so the side marker is hidden
             ' rather than moved. Their selected colour is White, which matches their flat hover
             ' colours.
@@ -249,10 +240,10 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnOverview.Click
-        If Not Panel1.Contains(overviw) Then
+    Private Sub bttnOverview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnOverview.Click
+        If Not Panel1.Contains(overviewPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(overviw)
+            Panel1.Controls.Add(overviewPage)
             picSlide.Visible = True
             ' picSlide lives in Panel2 with the buttons, so the clicked button's Y lines the
             ' marker up with it directly.
@@ -275,9 +266,9 @@ Public Class Form1
     End Sub
 
     Public Sub bttnOpersys_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnOpersys.Click
-        If Not Panel1.Contains(opersys) Then
+        If Not Panel1.Contains(operatingSystemPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(opersys)
+            Panel1.Controls.Add(operatingSystemPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnOpersys.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -298,9 +289,9 @@ Public Class Form1
     End Sub
 
     Public Sub bttnMotherbrd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnMotherbrd.Click
-        If Not Panel1.Contains(MtherBrd) Then
+        If Not Panel1.Contains(motherboardPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(MtherBrd)
+            Panel1.Controls.Add(motherboardPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnMotherbrd.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -321,9 +312,9 @@ Public Class Form1
     End Sub
 
     Public Sub bttnMemory_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnMemory.Click
-        If Not Panel1.Contains(memor) Then
+        If Not Panel1.Contains(memoryPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(memor)
+            Panel1.Controls.Add(memoryPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnMemory.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -344,9 +335,9 @@ Public Class Form1
     End Sub
 
     Public Sub bttnProcessor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnProcessor.Click
-        If Not Panel1.Contains(proc) Then
+        If Not Panel1.Contains(processorPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(proc)
+            Panel1.Controls.Add(processorPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnProcessor.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -367,9 +358,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnGraphiccrd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnGraphiccrd.Click
-        If Not Panel1.Contains(video) Then
+        If Not Panel1.Contains(graphicsPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(video)
+            Panel1.Controls.Add(graphicsPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnGraphiccrd.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -390,9 +381,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnDrivers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnDrivers.Click
-        If Not Panel1.Contains(dri) Then
+        If Not Panel1.Contains(driversPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(dri)
+            Panel1.Controls.Add(driversPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnDrivers.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -413,9 +404,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnPeripherals_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnPeripherals.Click
-        If Not Panel1.Contains(Peri) Then
+        If Not Panel1.Contains(peripheralsPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(Peri)
+            Panel1.Controls.Add(peripheralsPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnPeripherals.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -436,9 +427,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnInsSoft_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnInsSoft.Click
-        If Not Panel1.Contains(soft) Then
+        If Not Panel1.Contains(softwarePage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(soft)
+            Panel1.Controls.Add(softwarePage)
             picSlide.Location = New Point(picSlide.Location.X, bttnInsSoft.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -459,9 +450,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnRunProcess_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnRunProcess.Click
-        If Not Panel1.Contains(proses) Then
+        If Not Panel1.Contains(processesPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(proses)
+            Panel1.Controls.Add(processesPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnRunProcess.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -482,9 +473,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnHrdDsk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnHrdDsk.Click
-        If Not Panel1.Contains(stor) Then
+        If Not Panel1.Contains(storagePage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(stor)
+            Panel1.Controls.Add(storagePage)
             picSlide.Location = New Point(picSlide.Location.X, bttnHrdDsk.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -505,9 +496,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnBattery_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnBattery.Click
-        If Not Panel1.Contains(bat) Then
+        If Not Panel1.Contains(batteryPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(bat)
+            Panel1.Controls.Add(batteryPage)
             picSlide.Location = New Point(picSlide.Location.X, bttnBattery.Location.Y)
             picSlide.Visible = True
             bttnOverview.BackColor = Color.Transparent
@@ -528,9 +519,9 @@ Public Class Form1
     End Sub
 
     Private Sub bttnSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bttnSettings.Click
-        If Not Panel1.Contains(setd) Then
+        If Not Panel1.Contains(settingsPage) Then
             Panel1.Controls.Clear()
-            Panel1.Controls.Add(setd)
+            Panel1.Controls.Add(settingsPage)
             picSlide.Visible = False
             bttnOverview.BackColor = Color.Transparent
             bttnOpersys.BackColor = Color.Transparent

@@ -103,7 +103,7 @@ Public Class Settings
             dwmMargins.cxLeftWidth = 0
             dwmMargins.cxRightWidth = 0
             dwmMargins.cyTopHeight = 0
-            dwmMargins.cyButtomheight = 0
+            dwmMargins.cyBottomHeight = 0
             Dim handle As IntPtr = Form1.Handle
             Dim result As Integer = DwmExtendFrameIntoClientArea(handle, dwmMargins)
             Form1.Label1.ForeColor = Color.Black
@@ -138,7 +138,7 @@ Public Class Settings
             dwmMargins.cxRightWidth = 0
             ' Extends the glass 73 px down from Form1's top edge. The other sides stay unextended.
             dwmMargins.cyTopHeight = 73
-            dwmMargins.cyButtomheight = 0
+            dwmMargins.cyBottomHeight = 0
             Dim handle As IntPtr = Form1.Handle
             Dim result As Integer = DwmExtendFrameIntoClientArea(handle, dwmMargins)
             Form1.Label1.ForeColor = Color.White
@@ -165,10 +165,10 @@ Public Class Settings
         Public cxLeftWidth As Integer
         Public cxRightWidth As Integer
         Public cyTopHeight As Integer
-        Public cyButtomheight As Integer
+        Public cyBottomHeight As Integer
     End Structure
     Public Declare Function DwmExtendFrameIntoClientArea Lib "dwmapi.dll" _
-       (ByVal hWnd As IntPtr, ByRef pMarinset As MARGINS) As Integer
+       (ByVal hWnd As IntPtr, ByRef pMarInset As MARGINS) As Integer
     ''' <summary>
     ''' This is the same 5 px slide as the glass switch. Reaching 446 stores "1", which turns the
     ''' startup internet check off.

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Reads, once at construction, what the Overview shows of the operating system, the motherboard
-''' and the processor. Like ClsEDI, each loop keeps the last instance's values.
+''' and the processor. Like Form1.BatteryInfo, each loop keeps the last instance's values.
 ''' </summary>
 Public Class clsWMI
     Private m_OperBuildNum, m_OperManufac, m_OperServicePack As String
