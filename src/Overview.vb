@@ -8,17 +8,11 @@ Public Class Overview
     Public Shared Function IsConnectionAvailable()
         ' Just a fast request to the check address.
         Dim objUrl As New System.Uri(My.Settings.InternetCheckUrl)
-        Dim objWebReq As System.Net.WebRequest
-        objWebReq = System.Net.WebRequest.Create(objUrl)
-        Dim objResp As System.Net.WebResponse
+        Dim objWebReq As System.Net.WebRequest = System.Net.WebRequest.Create(objUrl)
         Try
-            objResp = objWebReq.GetResponse
-            objResp.Close()
-            objWebReq = Nothing
+            objWebReq.GetResponse.Close()
             Return "Connected"
         Catch ex As Exception
-            objResp = Nothing
-            objWebReq = Nothing
             Return "Not Connected"
         End Try
     End Function
@@ -52,20 +46,19 @@ Public Class Overview
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        d()
+        LoadOverview()
         russian()
     End Sub
     Public Shared uptime As String
 
-    Public Sub d()
+    Public Sub LoadOverview()
 
         tmrsysuptm.Enabled = True
         lblOSEdition.Text = My.Computer.Info.OSFullName & " (Build " & objWMi.OperBuildNum & ")"
         lblOSManufac.Text = objWMi.OperManufac
 
-        Dim SP_tmp = objWMi.OperServicePack
         ' With no service pack, the value and its "Service Pack:" caption are both hidden.
-        If SP_tmp <> "" Then
+        If objWMi.OperServicePack <> "" Then
             lblOsServicePck.Text = objWMi.OperServicePack
         Else
             lblOsServicePck.Visible = False
@@ -75,7 +68,7 @@ Public Class Overview
         lblMoModel.Text = objWMi.MoProduct
         lblprocessornm.Text = objWMi.ProcessorName
 
-        lblSysUptime.Text = Systemd.Uptime.ToString
+        lblSysUptime.Text = Systemd.Uptime
         lblSysBootUpDt.Text = Systemd.LastBootUpTime.ToString
 
         CheckOs.CheckUsingVersionNumber(PictureBox2)
@@ -103,9 +96,9 @@ Public Class Overview
     End Sub
 
     Private Sub tmrsysuptm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrsysuptm.Tick
-        lblSysUptime.Text = Systemd.Uptime.ToString
+        lblSysUptime.Text = Systemd.Uptime
         ' Kept in a Shared field so it can be read without an instance of this control.
-        uptime = Systemd.Uptime.ToString
+        uptime = Systemd.Uptime
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
@@ -174,18 +167,16 @@ Public Class Overview
     End Sub
 
     Private Sub tmrRM_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrRM.Tick
-        Dim totalRam As String = My.Computer.Info.TotalPhysicalMemory
-        Dim AvRam As String = My.Computer.Info.AvailablePhysicalMemory
         ' Bytes are turned into GB (1024 ^ 3) rounded to two decimals before the percentage is
         ' taken.
-        totalRam = Math.Round(totalRam / 1024 / 1024 / 1024, 2)
-        AvRam = Math.Round(AvRam / 1024 / 1024 / 1024, 2)
-        Dim usRam As String = totalRam - AvRam
+        Dim totalRam As Double = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024 / 1024, 2)
+        Dim availableRam As Double = Math.Round(My.Computer.Info.AvailablePhysicalMemory / 1024 / 1024 / 1024, 2)
+        Dim usedRam As Double = totalRam - availableRam
         ' Worked example: 8.00 GB total and 2.50 GB available give 5.50 used, 5.50 / 8.00 * 100 =
         ' 68.75, shown as 69 %.
-        Dim ram0dp As String = CInt(Math.Round(usRam / totalRam * 100, 0))
-        lblrmper.Text = ram0dp & " %"
-        ProgressBar1.Value = ram0dp
+        Dim usedPercent As Integer = CInt(Math.Round(usedRam / totalRam * 100, 0))
+        lblrmper.Text = usedPercent & " %"
+        ProgressBar1.Value = usedPercent
     End Sub
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
