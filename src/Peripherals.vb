@@ -19,26 +19,26 @@ Public Class Peripherals
     Public Sub Peripherals_Mouse()
         Dim i As Integer = 0
         Dim objWMIService As New Management.ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_PointingDevice")
-        For Each Mous As Management.ManagementObject In objWMIService.Get
-            treMou.Nodes.Add("Mouse : " & Mous("Caption"))
+        For Each Mouse As Management.ManagementObject In objWMIService.Get
+            treMou.Nodes.Add("Mouse : " & Mouse("Caption"))
             ' Nodes(i) is the node just added only because the tree starts empty; a second call
             ' would restart i at 0 and attach children to the earlier nodes.
-            treMou.Nodes(i).Nodes.Add("Manufacturer : " & Mous("Manufacturer"))
-            treMou.Nodes(i).Nodes.Add("PNP Device ID : " & Mous("pnpdeviceid"))
+            treMou.Nodes(i).Nodes.Add("Manufacturer : " & Mouse("Manufacturer"))
+            treMou.Nodes(i).Nodes.Add("PNP Device ID : " & Mouse("pnpdeviceid"))
 
             treMou.ExpandAll()
             treMou.Select()
             i += 1
-        Next Mous
+        Next Mouse
     End Sub
     Public Sub Peripherals_Keyboard()
         Dim i As Integer = 0
         Dim objWMIService As New Management.ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_Keyboard")
-        For Each Keybr As Management.ManagementObject In objWMIService.Get
-            treKeybrd.Nodes.Add("Keyboard : " & Keybr("Caption"))
-            treKeybrd.Nodes(i).Nodes.Add("PNP Device ID : " & Keybr("pnpdeviceid"))
+        For Each Keyboard As Management.ManagementObject In objWMIService.Get
+            treKeybrd.Nodes.Add("Keyboard : " & Keyboard("Caption"))
+            treKeybrd.Nodes(i).Nodes.Add("PNP Device ID : " & Keyboard("pnpdeviceid"))
             treKeybrd.ExpandAll()
             i += 1
-        Next Keybr
+        Next Keyboard
     End Sub
 End Class

@@ -8,7 +8,7 @@ Public Class Processe
     End Sub
 
     Public Shared Function EnumerateProcess(ByVal lstProName As ListView)
-        Dim Objmngmnt As ManagementObjectSearcher
+        Dim searcher As ManagementObjectSearcher
         ' Clearing first keeps i equal to the index of the item just added.
         lstProName.Items.Clear()
         Try
@@ -17,8 +17,8 @@ Public Class Processe
             Dim Query As String = "SELECT * FROM Win32_Process"
             Dim i As Integer = 0
 
-            Objmngmnt = New ManagementObjectSearcher("root\CIMV2", Query)
-            RetrieveData = Objmngmnt.Get()
+            searcher = New ManagementObjectSearcher("root\CIMV2", Query)
+            RetrieveData = searcher.Get()
 
             For Each Retrieved In RetrieveData
                 lstProName.Items.Add(Retrieved("Caption"))
@@ -39,29 +39,28 @@ Public Class Processe
     Public Shared Function EndProcess(ByVal lstprocesse As ListView)
         ' Each selected row runs its own full Win32_Process query.
         For a As Integer = 0 To lstprocesse.SelectedItems.Count - 1
-            Dim Col1 = lstprocesse.SelectedItems(a).Text
-            Dim Col2 = lstprocesse.SelectedItems(a).SubItems(1).Text
+            Dim selectedName = lstprocesse.SelectedItems(a).Text
+            Dim selectedId = lstprocesse.SelectedItems(a).SubItems(1).Text
             Try
-                Dim objmngmntend As ManagementObjectSearcher
+                Dim searcher As ManagementObjectSearcher
                 Dim RetrieveData As ManagementObjectCollection
                 Dim retrieved As ManagementObject
                 Dim Query As String = "SELECT * FROM Win32_Process"
-                Dim i As Integer = 0
 
-                objmngmntend = New ManagementObjectSearcher("root\CIMV2", Query)
-                RetrieveData = objmngmntend.Get()
+                searcher = New ManagementObjectSearcher("root\CIMV2", Query)
+                RetrieveData = searcher.Get()
 
                 For Each retrieved In RetrieveData
                     ' A failure on one process, such as it having exited before GetProcessById, is
                     ' swallowed so the remaining matches are still tried.
                     Try
 
-                        Dim CapEndProc = retrieved("Caption")
+                        Dim caption = retrieved("Caption")
                         Dim id = retrieved("ProcessId")
 
                         ' Matching is by Caption and ProcessId, so only the selected row's process is
                         ' ended, not every running process sharing its name.
-                        If CapEndProc = Col1 And id.ToString = Col2 Then
+                        If caption = selectedName And id.ToString = selectedId Then
                             Dim p = System.Diagnostics.Process.GetProcessById(id)
                             Try
                                 p.Kill()
@@ -83,9 +82,8 @@ Public Class Processe
     End Function
 
     Public Function DoubleClickEndProcess(ByVal lstprocess As ListView)
-        ' Adding 32 shows the question icon alongside Yes and No.
-        Dim messageyes As MsgBoxResult = MsgBox("Are You Sure you want to end this process", MsgBoxStyle.YesNo + 32)
-        If messageyes = MsgBoxResult.Yes Then
+        Dim answer As MsgBoxResult = MsgBox("Are You Sure you want to end this process", MsgBoxStyle.YesNo Or MsgBoxStyle.Question)
+        If answer = MsgBoxResult.Yes Then
             'Kill process
             EndProcess(lstproc)
             ' Rebuilding afterwards drops ended processes from the list.
