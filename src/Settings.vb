@@ -35,7 +35,7 @@ Public Class Settings
             lblToggStat2.Text = "Disabled"
 
         End If
-        ShowDriverssec()
+        ShowDriversSection()
         checkskinsenabled()
         ' Add any initialization after the InitializeComponent() call.
 
@@ -50,15 +50,15 @@ Public Class Settings
         End If
     End Sub
     Public Sub CheckOsForSkins()
-        Dim OS As String
         Dim ver As Version = Environment.OSVersion.Version
-        If ver >= New Version(6, 1, 7600) Then : OS = "7"
-        ElseIf ver >= New Version(6, 0) Then : OS = "vista"
-        ElseIf ver >= New Version(5, 1) Then : OS = "xp"
+        ' On 7 and Vista the glass switch stays as the designer made it.
+        If ver >= New Version(6, 1, 7600) Then
+        ElseIf ver >= New Version(6, 0) Then
+        ElseIf ver >= New Version(5, 1) Then
             PictureBox4.Enabled = False
             togglebutton.Enabled = False
             togglebutton.Location = New Point(446, togglebutton.Location.Y)
-        ElseIf ver >= New Version(5, 0) Then : OS = "2000"
+        ElseIf ver >= New Version(5, 0) Then
             PictureBox4.Enabled = False
             togglebutton.Enabled = False
             togglebutton.Location = New Point(446, togglebutton.Location.Y)
@@ -74,12 +74,12 @@ Public Class Settings
     ''' Hides the Drivers option on versions below 6.0. The box starts unchecked and the user cannot
     ''' reach it, so cheddri is then written as "0".
     ''' </summary>
-    Public Sub ShowDriverssec()
-        Dim OS As String
+    Public Sub ShowDriversSection()
         Dim ver As Version = Environment.OSVersion.Version
-        If ver >= New Version(6, 1, 7600) Then : OS = "7"
-        ElseIf ver >= New Version(6, 0) Then : OS = "vista"
-        ElseIf ver >= New Version(5, 1) Then : OS = "xp"
+        ' On 7 and Vista the Drivers box stays.
+        If ver >= New Version(6, 1, 7600) Then
+        ElseIf ver >= New Version(6, 0) Then
+        ElseIf ver >= New Version(5, 1) Then
             chedri.Visible = False
 
         Else
@@ -104,8 +104,7 @@ Public Class Settings
             dwmMargins.cxRightWidth = 0
             dwmMargins.cyTopHeight = 0
             dwmMargins.cyBottomHeight = 0
-            Dim handle As IntPtr = Form1.Handle
-            Dim result As Integer = DwmExtendFrameIntoClientArea(handle, dwmMargins)
+            DwmExtendFrameIntoClientArea(Form1.Handle, dwmMargins)
             Form1.Label1.ForeColor = Color.Black
             Form1.Label3.ForeColor = Color.Black
             Form1.BackColor = Color.FromArgb(229, 229, 229)
@@ -139,8 +138,7 @@ Public Class Settings
             ' Extends the glass 73 px down from Form1's top edge. The other sides stay unextended.
             dwmMargins.cyTopHeight = 73
             dwmMargins.cyBottomHeight = 0
-            Dim handle As IntPtr = Form1.Handle
-            Dim result As Integer = DwmExtendFrameIntoClientArea(handle, dwmMargins)
+            DwmExtendFrameIntoClientArea(Form1.Handle, dwmMargins)
             Form1.Label1.ForeColor = Color.White
             Form1.Label3.ForeColor = Color.White
             Form1.BackColor = Color.Black
