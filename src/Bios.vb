@@ -4,17 +4,17 @@ Public Class Bios
         Dim dtReleaseDate As New DateTime
 
         'Retrieve BIOS Release Date
-        Dim ot As New Management.ManagementObjectSearcher("SELECT * FROM Win32_BIOS")
-        Dim ct As Management.ManagementObjectCollection = ot.Get()
+        Dim searcher As New Management.ManagementObjectSearcher("SELECT * FROM Win32_BIOS")
+        Dim bioses As Management.ManagementObjectCollection = searcher.Get()
         Dim mo As Management.ManagementObject
         ' Only the last returned instance's date survives; if none come back, the default DateTime
         ' is returned.
-        For Each mo In ct
+        For Each mo In bioses
             dtReleaseDate = Management.ManagementDateTimeConverter.ToDateTime(mo("releasedate"))
             mo.Dispose()
         Next
-        ct.Dispose()
-        ot.Dispose()
+        bioses.Dispose()
+        searcher.Dispose()
         Return dtReleaseDate
     End Function
 End Class

@@ -46,7 +46,7 @@ Public Class Dialog1
     End Function
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        IO.File.WriteAllText(IO.Path.Combine(Validation.Valsoftworkplac(), "Report.txt"), txtReport.Text)
+        IO.File.WriteAllText(IO.Path.Combine(Validation.ValidateWorkplace(), "Report.txt"), txtReport.Text)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -154,7 +154,7 @@ Public Class Form1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
-        Validation.Valsoftworkplac()
+        Validation.ValidateWorkplace()
         ' The splash texts run in the same order as the constructors that follow, so each message
         ' names the page currently being loaded.
         FormSplash.Status("Loading About...")

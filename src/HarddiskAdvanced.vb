@@ -1,5 +1,4 @@
 Imports System.Management
-Imports System
 
 Public Class HarddiskAdvanced
 
@@ -7,8 +6,8 @@ Public Class HarddiskAdvanced
         Dim i As Integer = 0
         ' Any WMI or conversion error ends the listing with no message; nodes already added stay.
         Try
-            Dim mc As New ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_DiskDrive")
-            Dim disks As ManagementObjectCollection = mc.Get()
+            Dim searcher As New ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_DiskDrive")
+            Dim disks As ManagementObjectCollection = searcher.Get()
 
             treHrdDskAdvan.Nodes.Clear()
             For Each winHD As ManagementObject In disks
@@ -34,7 +33,7 @@ Public Class HarddiskAdvanced
                 winHD.Dispose()
             Next winHD
             disks.Dispose()
-            mc.Dispose()
+            searcher.Dispose()
         Catch ex As Exception
 
         End Try

@@ -8,7 +8,6 @@ Public Class Systemd
         ' Rounds to the nearest minute; e.g. 9,000,000 ms gives 150 minutes, shown as "2 hour and
         ' 30 min".
         Dim TotalMin As Integer = Math.Round(UpTimeMs / 1000 / 60) ' Convert into minutes 
-        Dim Hour As Double = Math.Round(((UpTimeMs / 1000) / 60) / 60, 2) ' Convert into hours
         Dim UpHour As Double = Math.Floor(TotalMin / 60) ' Calculate the hour for remainder
         Dim UpMin As Integer = TotalMin Mod 60 ' Rest in min
         ' At exactly 60 minutes or less, only the minute count is shown.
