@@ -78,8 +78,8 @@ Public Class Overview
         If My.Settings.CheIntStatusOnStart = "0" Then
             FormSplash.Status("Checking Internet Status...")
             lblInternet.Text = IsConnectionAvailable()
-            ' The IP lookup is made only after a successful connection check.
-            If IsConnectionAvailable() = "Connected" Then
+            ' The IP lookup is made only after a successful connection check, which is asked once.
+            If lblInternet.Text = "Connected" Then
                 lblIPAddress.Text = GetIPAddress()
             Else
                 lblIPAddress.Text = "Not Connected to Internet"
